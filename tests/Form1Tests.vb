@@ -1,3 +1,6 @@
+Option Strict On
+Option Explicit On 
+
 Public Class Form1Tests
 
     Shared ReadOnly strNames() As String = {"George Washington", "Martha Washington", "Abraham Lincoln", "Mary Lincoln",
