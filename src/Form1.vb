@@ -10,6 +10,7 @@ Public Class Form1
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        Randomize() 'seeds Rnd from the clock, so each start gives other random elements
     End Sub
 
     ''' <summary>

@@ -68,4 +68,25 @@ Public Class Form1Tests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Random_GivesOtherNamesOnEachStart()
+        ' A new thread starts Visual Basic's generator afresh, as a new start of the program does.
+        Dim strRuns(1) As String
+        For intRun As Integer = 0 To 1
+            Dim intThis As Integer = intRun
+            Dim thrRun As New Threading.Thread(
+                Sub()
+                    Using frm As varSSLoop.Form1 = ShowForm()
+                        For i As Integer = 1 To 20
+                            strRuns(intThis) &= ClickButton(frm, "btnRandom") & vbNewLine
+                        Next
+                    End Using
+                End Sub)
+            thrRun.Start()
+            thrRun.Join()
+            Threading.Thread.Sleep(100) 'Randomize reads a clock that ticks a few milliseconds apart
+        Next
+        Assert.NotEqual(strRuns(0), strRuns(1))
+    End Sub
 End Class
